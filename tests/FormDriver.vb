@@ -1,0 +1,39 @@
+' Drives the avHelper form as a user would: shows it, types into one focused box at a time and
+' lets Timer1 tick by pumping the message loop for a bounded time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class FormDriver
+    Implements IDisposable
+
+    Public ReadOnly Form As New Global.avHelper.avHelper()
+
+    Public Sub New()
+        Form.Show()
+        Pump()
+    End Sub
+
+    Public Function Box(ByVal name As String) As Control
+        Return Form.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Focuses the box, types the text into it and lets the timer tick.</summary>
+    Public Sub Type(ByVal name As String, ByVal text As String)
+        Dim target As Control = Box(name)
+        Form.ActiveControl = target
+        target.Text = text
+        Pump()
+    End Sub
+
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Close()
+        Form.Dispose()
+    End Sub
+End Class
