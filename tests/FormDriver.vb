@@ -16,12 +16,21 @@ Public Class FormDriver
         Return Form.Controls.Find(name, True)(0)
     End Function
 
-    ''' <summary>Focuses the box, types the text into it and lets the timer tick.</summary>
+    ''' <summary>Opens the box's tab, focuses the box, types the text into it and lets the timer tick.</summary>
     Public Sub Type(ByVal name As String, ByVal text As String)
         Dim target As Control = Box(name)
+        OpenTab(target)
         Form.ActiveControl = target
         target.Text = text
         Pump()
+    End Sub
+
+    Public Sub OpenTab(ByVal target As Control)
+        Dim page As Control = target
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        CType(page.Parent, TabControl).SelectedTab = page
     End Sub
 
     Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
