@@ -212,7 +212,7 @@ EndHereMetersOrFeet2:
             mmEnt.Text = Math.Round(Val(hpaEnt.Text) * 0.750061682704, 2)
             inEnt.Text = Math.Round(Val(hpaEnt.Text) * 0.02953, 2)
             ' Converts QNH to inHg and takes off 1 inHg per 1000 ft of elevation in feet. For
-            ' example, 1013.21 hPa at 1000 ft gives 28.92 inHg, 979.34 hPa and 734.57 mm.
+            ' example, 1013.21 hPa at 1000 ft gives 28.92 inHg, 979.35 hPa and 734.57 mm.
             qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) / 0.02953), 2)
             qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) * 25.4, 2)
             qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000, 2)
