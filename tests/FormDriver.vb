@@ -25,6 +25,13 @@ Public Class FormDriver
         Pump()
     End Sub
 
+    ''' <summary>Raises the control's KeyDown as a key press on it would.</summary>
+    Public Sub PressKey(ByVal name As String, ByVal key As Keys)
+        Dim target As Control = Box(name)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New KeyEventArgs(key)})
+        Pump()
+    End Sub
+
     Public Sub OpenTab(ByVal target As Control)
         Dim page As Control = target
         Do Until TypeOf page Is TabPage
