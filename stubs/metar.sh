@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Stand-ins for the two METAR servers, which can't be reached here, on this machine:
-# NOAA's FTP server is Debian's pyftpdlib serving data/ (anonymous, read-only) and VATSIM's
-# metar.php is VatsimMetar/. A hosts line points both names at 127.0.0.1.
+# NOAA's FTP server is Debian's pyftpdlib serving this folder, where data/ lies (anonymous,
+# read-only), and VATSIM's metar.php is VatsimMetar/. A hosts line points both names at 127.0.0.1.
 # Usage: bash stubs/metar.sh start | stop
 set -e
 cd "$(dirname "$0")"
