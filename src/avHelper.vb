@@ -271,9 +271,9 @@ EndHereHPAINHG:
         Label31.Text = finalradius & " km" & ", " & Math.Round(finalradius / 1.852, 1) & " nm"
         Label32.Text = Math.Round(turndistance, 1) & " km" & ", " & Math.Round(turndistance / 1.852, 1) & " nm"
 
-        airspeed = speedkts.Text
+        airspeed = speedkts.Text * 1.68780986
 
-        turnangleradian = 0.017444444444444446 * bankangle.Value
+        turnangleradian = 0.017453292519943295 * bankangle.Value
 
         ' sk1 is the time for a full circle and gs is that time per degree. Below, gs is reused
         ' for the descent distance.

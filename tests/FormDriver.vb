@@ -1,13 +1,14 @@
-' Drives the avHelper form as a user would: shows it, types into one focused box at a time and
-' lets Timer1 tick by pumping the message loop for a bounded time.
+' Drives the avHelper form, or another such as Form1, as a user would: shows it, types into one
+' focused box at a time and lets Timer1 tick by pumping the message loop for a bounded time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class FormDriver
     Implements IDisposable
 
-    Public ReadOnly Form As New Global.avHelper.avHelper()
+    Public ReadOnly Form As Form
 
-    Public Sub New()
+    Public Sub New(Optional ByVal shown As Form = Nothing)
+        Form = If(shown, New Global.avHelper.avHelper())
         Form.Show()
         Pump()
     End Sub

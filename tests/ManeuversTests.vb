@@ -10,7 +10,7 @@ Public Class ManeuversTests
             driver.Pump()
             Assert.Equal("3.4 km, 1.8 nm", driver.Box("Label31").Text)
             Assert.Equal("3.4 km, 1.8 nm", driver.Box("Label32").Text)
-            Assert.Equal("23 seconds", driver.Box("Label35").Text)
+            Assert.Equal("39 seconds", driver.Box("Label35").Text)
             Assert.Equal("1.2", driver.Box("Label40").Text)
             driver.Type("speedkph", "1000")
             Assert.Equal("540", driver.Box("speedkts").Text)
@@ -18,6 +18,13 @@ Public Class ManeuversTests
             driver.PressKey("turnangle", Keys.Right)
             Assert.Equal("31", driver.Box("Label27").Text)
             Assert.Equal("91", driver.Box("Label28").Text)
+        End Using
+        Using pocket As New FormDriver(New Form1())
+            pocket.Box("speedkts").Text = "270"
+            CType(pocket.Box("bankangle"), TrackBar).Value = 30
+            CType(pocket.Box("turnangle"), TrackBar).Value = 90
+            pocket.Pump()
+            Assert.Equal("39 seconds", pocket.Box("resturntime").Text)
         End Using
     End Sub
 
