@@ -20,11 +20,10 @@ Public Class Form1
         If elev.Text = "" Then elev.Text = 0
 
         ' QFE is QNH in inches less one inch per 1000 ft of elevation. For example, 1013.21 hPa is
-        ' 29.92 in, so at 1000 ft it gives 28.92 in, 734.57 mm and 979.35 hPa. Elevation goes
-        ' through implicit string conversion rather than Val, so non-numeric text throws.
-        qfehpa.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000)) / 0.02953, 2)
-        qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000)) * 25.4, 2)
-        qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000), 2)
+        ' 29.92 in, so at 1000 ft it gives 28.92 in, 734.57 mm and 979.35 hPa.
+        qfehpa.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000)) / 0.02953, 2)
+        qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000)) * 25.4, 2)
+        qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000), 2)
 
     End Sub
 
@@ -41,12 +40,12 @@ Public Class Form1
         ' Knots and kph are rounded to whole numbers. A value typed in one box can therefore
         ' round-trip to a slightly different value.
         If speedkts.Focused = True Then
-            speedkph.Text = Math.Round(CDbl(speedkts.Text) / 0.539956803, 0)
+            speedkph.Text = Math.Round(Val(speedkts.Text) / 0.539956803, 0)
             speedkts.Focus()
         End If
 
         If speedkph.Focused = True Then
-            speedkts.Text = Math.Round(CDbl(speedkph.Text) * 0.539956803, 0)
+            speedkts.Text = Math.Round(Val(speedkph.Text) * 0.539956803, 0)
             speedkph.Focus()
         End If
 
@@ -58,7 +57,7 @@ Public Class Form1
             ' Subtracts 1000 ft for each inch the field pressure is below 29.92. For example, TL
             ' 5000 ft with QFE 28.92 gives 4000 ft. This reads qfein, so qfein must be current
             ' before this line runs.
-            kvfeet.Text = Math.Round(tlfeet.Text - ((29.92 - qfein.Text) * 1000), 1)
+            kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             tlmeters.Focus()
         End If
@@ -68,7 +67,7 @@ kad:
                 GoTo kad1
             End If
             tlmeters.Text = Math.Round(Val(tlfeet.Text) / 3.2808399, 1)
-            kvfeet.Text = Math.Round(tlfeet.Text - ((29.92 - qfein.Text) * 1000), 1)
+            kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             tlfeet.Focus()
         End If
@@ -104,55 +103,55 @@ kad1:
 
         If elev.Focused = True Then
             elevm.Text = Math.Round(Val(elev.Text) / 3.2808399, 1)
-            kvfeet.Text = Math.Round(tlfeet.Text - ((29.92 - qfein.Text) * 1000), 1)
+            kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             elev.Focus()
         End If
 
         If elevm.Focused = True Then
             elev.Text = Math.Round(Val(elevm.Text) * 3.2808399, 1)
-            kvfeet.Text = Math.Round(tlfeet.Text - ((29.92 - qfein.Text) * 1000), 1)
+            kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             elevm.Focus()
         End If
 
         If entKph.Focused = True Then
             entKnots.Text = Math.Round(Val(entKph.Text) * 0.539956803, 1)
-            entMS.Text = Math.Round(entKph.Text * 1000 / 3600, 1)
+            entMS.Text = Math.Round(Val(entKph.Text) * 1000 / 3600, 1)
             ' 1 kph is 16.667 m/min, which is 54.68 ft/min.
-            entFPM.Text = Math.Round(entKph.Text * 54.6806649, 1)
+            entFPM.Text = Math.Round(Val(entKph.Text) * 54.6806649, 1)
             entKph.Focus()
         End If
 
         If entKnots.Focused Then
             entKph.Text = Math.Round(Val(entKnots.Text) / 0.539956803, 1)
-            entMS.Text = Math.Round(entKnots.Text * 0.514444444, 1)
-            entFPM.Text = Math.Round(entKnots.Text * 101.268591, 1)
+            entMS.Text = Math.Round(Val(entKnots.Text) * 0.514444444, 1)
+            entFPM.Text = Math.Round(Val(entKnots.Text) * 101.268591, 1)
             entKnots.Focus()
         End If
 
         If entMS.Focused Then
-            entKph.Text = Math.Round(entMS.Text * 3.6, 1)
-            entKnots.Text = Math.Round(entMS.Text / 0.514444444, 1)
-            entFPM.Text = Math.Round(entMS.Text * 196.850393701, 1)
+            entKph.Text = Math.Round(Val(entMS.Text) * 3.6, 1)
+            entKnots.Text = Math.Round(Val(entMS.Text) / 0.514444444, 1)
+            entFPM.Text = Math.Round(Val(entMS.Text) * 196.850393701, 1)
             entMS.Focus()
         End If
 
         If windms.Focused Then
-            windkts.Text = Math.Round(windms.Text / 0.514444444, 1)
+            windkts.Text = Math.Round(Val(windms.Text) / 0.514444444, 1)
             windms.Focus()
         End If
 
         If windkts.Focused Then
-            windms.Text = Math.Round(windkts.Text * 0.514444444, 1)
+            windms.Text = Math.Round(Val(windkts.Text) * 0.514444444, 1)
             windkts.Focus()
         End If
 
 
         If entFPM.Focused Then
-            entKph.Text = Math.Round(entFPM.Text * 0.018288, 1)
-            entKnots.Text = Math.Round(entFPM.Text * 0.00987473002, 1)
-            entMS.Text = Math.Round(entFPM.Text / 196.850393701, 1)
+            entKph.Text = Math.Round(Val(entFPM.Text) * 0.018288, 1)
+            entKnots.Text = Math.Round(Val(entFPM.Text) * 0.00987473002, 1)
+            entMS.Text = Math.Round(Val(entFPM.Text) / 196.850393701, 1)
             entFPM.Focus()
         End If
 
@@ -167,12 +166,12 @@ kad1:
 
 
         If cdm.Focused = True Then
-            cdft.Text = Math.Round(cdm.Text * 3.2808399, 0)
+            cdft.Text = Math.Round(Val(cdm.Text) * 3.2808399, 0)
             cdm.Focus()
         End If
 
         If cdft.Focused Then
-            cdm.Text = Math.Round(cdft.Text / 3.2808399, 0)
+            cdm.Text = Math.Round(Val(cdft.Text) / 3.2808399, 0)
             cdft.Focus()
         End If
 
@@ -184,10 +183,10 @@ kad1:
             inEnt.Text = Math.Round(Val(hpaEnt.Text) * 0.02953, 2)
             ' qfein has to be written before kvfeet is computed on the next lines. Otherwise
             ' kvfeet uses the previous QFE.
-            qfehpa.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000)) / 0.02953, 2)
-            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000)) * 25.4, 2)
-            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000), 2)
-            kvfeet.Text = Math.Round(tlfeet.Text - ((29.92 - qfein.Text) * 1000), 1)
+            qfehpa.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000)) / 0.02953, 2)
+            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000)) * 25.4, 2)
+            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000), 2)
+            kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             hpaEnt.Focus()
         End If
@@ -197,15 +196,15 @@ kad2:
             ' already rounded to two decimals.
             hpaEnt.Text = Math.Round(Val(inEnt.Text) / 0.02953, 2)
             mmEnt.Text = Math.Round(Val(inEnt.Text) * 25.4, 2)
-            qfehpa.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000)) / 0.02953, 2)
-            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000)) * 25.4, 2)
-            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - (elev.Text / 1000), 2)
-            kvfeet.Text = Math.Round(tlfeet.Text - ((29.92 - qfein.Text) * 1000), 1)
+            qfehpa.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000)) / 0.02953, 2)
+            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000)) * 25.4, 2)
+            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - (Val(elev.Text) / 1000), 2)
+            kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             inEnt.Focus()
         End If
 
-        Dim speedh As Double = speedkph.Text * 1000 / 3600
+        Dim speedh As Double = Val(speedkph.Text) * 1000 / 3600
         Dim bankang As Double = bankangle.Value * 0.017453292519943295
         Dim turnang As Double = turnangle.Value * 0.017453292519943295
 
@@ -227,7 +226,7 @@ kad2:
         Dim TAS As Double
         Dim Bank0 As Double
         Dim ACR, ATT As Double
-        TAS = (speedkts.Text) * 1.68780986
+        TAS = Val(speedkts.Text) * 1.68780986
         Bank0 = 0.017453292519943295 * bankangle.Value
         ' This is the time for a full 360° circle from TAS in ft/s (1.68781 per knot), to match g
         ' in ft/s². ATT is that time per degree. For example, 270 kts at 30° gives 0.428 s per
@@ -245,7 +244,7 @@ kad2:
         ' Time in seconds is cdm·10/TrackBar2, and distance in km is that time × kph/3.6/1000,
         ' which folds into this expression. For example, 3000 m at 5.0 m/s is 600 s, and at 300
         ' kph that gives 50 km. Both sliders have a minimum of 1, so the divisor is never zero.
-        resdishuh = ((((cdm.Text) / TrackBar2.Value) * ((TrackBar1.Value) * (0.277777778)))) / 100
+        resdishuh = (((Val(cdm.Text) / TrackBar2.Value) * ((TrackBar1.Value) * (0.277777778)))) / 100
         resdis.Text = CStr(Math.Round(resdishuh, 1)) & " km, " & CStr(Math.Round(((resdishuh) * 0.539956803), 1)) & " nm"
         ' Distance divided by speed gives hours. The ×100×0.6 step turns hours into minutes, so
         ' the 50 km at 300 kph above shows 10 min.
@@ -258,14 +257,14 @@ kad2:
         Dim headwind1 As String
         headwind1 = "Headwind component: "
 
-        windheading = (windhdg.Text) * 0.017453292519943295
-        rwyheading = (rwyhdg.Text) * 0.017453292519943295
+        windheading = Val(windhdg.Text) * 0.017453292519943295
+        rwyheading = Val(rwyhdg.Text) * 0.017453292519943295
         ' A positive value means wind from the right. For example, runway 090 with wind from 120
         ' at 20 kts gives 10 kts from the right.
-        strr = (-Math.Sin(rwyheading - windheading) * (windkts.Text))
+        strr = (-Math.Sin(rwyheading - windheading) * Val(windkts.Text))
         ' A negative value means wind from ahead, so the same example gives 17.3 kts of headwind.
         ' The sign is removed for display below. An exact zero keeps the "Headwind" wording.
-        strh = (-Math.Cos(rwyheading - windheading) * (windkts.Text))
+        strh = (-Math.Cos(rwyheading - windheading) * Val(windkts.Text))
 
         Dim lr1 As String
         lr1 = "R"

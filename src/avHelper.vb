@@ -34,7 +34,7 @@ Public Class avHelper
 
 
 
-       ' An emptied focused box becomes 0 so the implicit string-to-number conversions below
+       ' An emptied focused box becomes 0 so the string-to-number conversions below
        ' always get a number. The two speed boxes get the same treatment even without focus,
        ' because the turn math reads them every tick.
        If Me.ActiveControl.Text = "" Then
@@ -49,7 +49,7 @@ Public Class avHelper
 
         ' Read once, before the branches below can rewrite tlfeet. A kvfeet worked out in this
         ' tick uses the tlfeet value from the start of the tick.
-        Res = tlfeet.Text
+        Res = Val(tlfeet.Text)
 
         ' The METAR boxes hold text, so the 0 written above is cleared again. This only works
         ' because it comes after that step.
@@ -69,12 +69,12 @@ Public Class avHelper
 
 
         If Me.ActiveControl Is speedkph Then
-            speedkts.Text = Math.Round(CDbl(speedkph.Text) * 0.539956803, 0)
+            speedkts.Text = Math.Round(Val(speedkph.Text) * 0.539956803, 0)
 
         End If
 
         If Me.ActiveControl Is speedkts Then
-            speedkph.Text = Math.Round(CDbl(speedkts.Text) / 0.539956803, 0)
+            speedkph.Text = Math.Round(Val(speedkts.Text) / 0.539956803, 0)
         End If
 
         If Me.ActiveControl Is tlmeters Then
@@ -144,42 +144,42 @@ EndHereMetersOrFeet2:
         End If
         If Me.ActiveControl Is entKph Then
             entKnots.Text = Math.Round(Val(entKph.Text) * 0.539956803, 1)
-            entMS.Text = Math.Round(entKph.Text * 1000 / 3600, 1)
-            entFPM.Text = Math.Round(entKph.Text * 54.6806649, 1)
+            entMS.Text = Math.Round(Val(entKph.Text) * 1000 / 3600, 1)
+            entFPM.Text = Math.Round(Val(entKph.Text) * 54.6806649, 1)
 
         End If
 
         If Me.ActiveControl Is entKnots Then
 
             entKph.Text = Math.Round(Val(entKnots.Text) / 0.539956803, 1)
-            entMS.Text = Math.Round(entKnots.Text * 0.514444444, 1)
-            entFPM.Text = Math.Round(entKnots.Text * 101.268591, 1)
+            entMS.Text = Math.Round(Val(entKnots.Text) * 0.514444444, 1)
+            entFPM.Text = Math.Round(Val(entKnots.Text) * 101.268591, 1)
 
         End If
 
         If Me.ActiveControl Is entMS Then
 
-            entKph.Text = Math.Round(entMS.Text * 3.6, 1)
-            entKnots.Text = Math.Round(entMS.Text / 0.514444444, 1)
-            entFPM.Text = Math.Round(entMS.Text * 196.850393701, 1)
+            entKph.Text = Math.Round(Val(entMS.Text) * 3.6, 1)
+            entKnots.Text = Math.Round(Val(entMS.Text) / 0.514444444, 1)
+            entFPM.Text = Math.Round(Val(entMS.Text) * 196.850393701, 1)
         End If
 
 
         If Me.ActiveControl Is windms Then
 
-            windkts.Text = Math.Round(windms.Text / 0.514444444, 1)
+            windkts.Text = Math.Round(Val(windms.Text) / 0.514444444, 1)
         End If
 
         If Me.ActiveControl Is windkts Then
 
-            windms.Text = Math.Round(windkts.Text * 0.514444444, 1)
+            windms.Text = Math.Round(Val(windkts.Text) * 0.514444444, 1)
         End If
 
         If Me.ActiveControl Is entFPM Then
 
-            entKph.Text = Math.Round(entFPM.Text * 0.018288, 1)
-            entKnots.Text = Math.Round(entFPM.Text * 0.00987473002, 1)
-            entMS.Text = Math.Round(entFPM.Text / 196.850393701, 1)
+            entKph.Text = Math.Round(Val(entFPM.Text) * 0.018288, 1)
+            entKnots.Text = Math.Round(Val(entFPM.Text) * 0.00987473002, 1)
+            entMS.Text = Math.Round(Val(entFPM.Text) / 196.850393701, 1)
 
         End If
 
@@ -195,13 +195,13 @@ EndHereMetersOrFeet2:
 
         If Me.ActiveControl Is cdm Then
 
-            cdft.Text = Math.Round(cdm.Text * 3.2808399, 0)
+            cdft.Text = Math.Round(Val(cdm.Text) * 3.2808399, 0)
 
         End If
 
         If Me.ActiveControl Is cdft Then
 
-            cdm.Text = Math.Round(cdft.Text / 3.2808399, 0)
+            cdm.Text = Math.Round(Val(cdft.Text) / 3.2808399, 0)
 
         End If
 
@@ -213,9 +213,9 @@ EndHereMetersOrFeet2:
             inEnt.Text = Math.Round(Val(hpaEnt.Text) * 0.02953, 2)
             ' Converts QNH to inHg and takes off 1 inHg per 1000 ft of elevation in feet. For
             ' example, 1013.21 hPa at 1000 ft gives 28.92 inHg, 979.35 hPa and 734.57 mm.
-            qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) / 0.02953), 2)
-            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) * 25.4, 2)
-            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000, 2)
+            qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
+            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
+            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
             kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
@@ -226,9 +226,9 @@ EndHereHPAINHG:
 
             hpaEnt.Text = Math.Round(Val(mmEnt.Text) / 0.750061682704, 2)
             inEnt.Text = Math.Round(Val(mmEnt.Text) / 25.4, 2)
-            qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) / 0.02953), 2)
-            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) * 25.4, 2)
-            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000, 2)
+            qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
+            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
+            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
             kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
@@ -241,9 +241,9 @@ EndHereHPAINHG:
 
             hpaEnt.Text = Math.Round(Val(inEnt.Text) / 0.02953, 2)
             mmEnt.Text = Math.Round(Val(inEnt.Text) * 25.4, 2)
-            qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) / 0.02953), 2)
-            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) * 25.4, 2)
-            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000, 2)
+            qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
+            qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
+            qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
             kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
@@ -253,7 +253,7 @@ EndHereHPAINHG:
 
         'Turns
 
-        speed = speedkph.Text * 1000 / 3600
+        speed = Val(speedkph.Text) * 1000 / 3600
 
         ' The bank slider is limited to 1..89 and the turn slider to 1..179, so both tangents
         ' below stay finite and nonzero.
@@ -271,7 +271,7 @@ EndHereHPAINHG:
         Label31.Text = finalradius & " km" & ", " & Math.Round(finalradius / 1.852, 1) & " nm"
         Label32.Text = Math.Round(turndistance, 1) & " km" & ", " & Math.Round(turndistance / 1.852, 1) & " nm"
 
-        airspeed = speedkts.Text * 1.68780986
+        airspeed = Val(speedkts.Text) * 1.68780986
 
         turnangleradian = 0.017453292519943295 * bankangle.Value
 
@@ -293,7 +293,7 @@ EndHereHPAINHG:
         ' have a minimum of 1, so neither divisor is zero. Height over vertical speed gives
         ' seconds, times speed gives metres, then km. For example, 3000 m at 5 m/s (value 50) and
         ' 500 kph gives 83.3 km.
-        gs = (cdm.Text / TrackBar2.Value * ((TrackBar1.Value * 0.277777778))) / 100 'метры в секунду
+        gs = (Val(cdm.Text) / TrackBar2.Value * ((TrackBar1.Value * 0.277777778))) / 100 'метры в секунду
 
         Label57.Text = Math.Round(gs, 1) & " km" & ", " & Math.Round(gs * 0.539956803, 1) & " nm"
 
@@ -311,15 +311,15 @@ EndHereHPAINHG:
 
         Dim WindOrientation As String
         WindOrientation = "Headwind component: "
-        windrad = windhdg.Text * 0.017453292519943295
-        rwyrad = rwyhdg.Text * 0.017453292519943295
+        windrad = Val(windhdg.Text) * 0.017453292519943295
+        rwyrad = Val(rwyhdg.Text) * 0.017453292519943295
         ' Positive means wind from the right of the runway heading. For example, 20 kt from 120 on
         ' runway 090 gives 10 kt R and 17.3 kt headwind.
-        crosswind = -Math.Sin(rwyrad - windrad) * windkts.Text
+        crosswind = -Math.Sin(rwyrad - windrad) * Val(windkts.Text)
 
         ' Negative means headwind and positive means tailwind. At exactly zero, the defaults "R"
         ' and "Headwind" stay.
-        headwind = -Math.Cos(rwyrad - windrad) * windkts.Text
+        headwind = -Math.Cos(rwyrad - windrad) * Val(windkts.Text)
         WindDir = "R" ' Direction of crosswind
         If crosswind > 0 Then
             WindDir = "R"
@@ -446,10 +446,10 @@ EndHereHPAINHG:
         If elev.Text = "" Then
             elev.Text = 0
         End If
-        qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) / 0.02953), 2)
+        qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
 
-        qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000) * 25.4, 2)
-        qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - elev.Text / 1000, 2)
+        qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
+        qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
 
     End Sub
 

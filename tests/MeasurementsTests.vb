@@ -40,6 +40,15 @@ Public Class MeasurementsTests
             Assert.Equal("10 kts 5.1 m/s R", driver.Box("crosswind").Text)
             Assert.Equal("Headwind component: ", driver.Box("headwind").Text)
             Assert.Equal("17.3 kts 8.9 m/s ", driver.Box("headwindd").Text)
+            driver.Type("windhdg", "-")
+            Assert.Equal("20 kts 10.3 m/s L", driver.Box("crosswind").Text)
+        End Using
+        Using pocket As New FormDriver(New Form1())
+            pocket.Box("windkts").Text = "20"
+            pocket.Box("rwyhdg").Text = "090"
+            pocket.Box("windhdg").Text = "-"
+            pocket.Pump()
+            Assert.Equal("20 kts 10.3 m/s L", pocket.Box("crosswind").Text)
         End Using
     End Sub
 

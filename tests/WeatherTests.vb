@@ -19,6 +19,14 @@ Public Class WeatherTests
             Assert.Equal("1013.21", driver.Box("hpaEnt").Text)
             Assert.Equal("759.97", driver.Box("mmEnt").Text)
             Assert.Equal("734.57", driver.Box("qfemm").Text)
+            driver.Type("elev", "-")
+            Assert.Equal("1013.21", driver.Box("qfehpa").Text)
+        End Using
+        Using pocket As New FormDriver(New Form1())
+            pocket.Box("elev").Text = "1000"
+            Assert.Equal("979.35", pocket.Box("qfehpa").Text)
+            pocket.Box("elev").Text = "-"
+            Assert.Equal("1013.21", pocket.Box("qfehpa").Text)
         End Using
     End Sub
 
