@@ -383,42 +383,50 @@ EndHereHPAINHG:
             Case Is <= 3
                 MsgBox("Enter correct ICAO code")
             Case 4
-                If RadioButton1.Checked = True Then
-                    ' Steps 0..5 match the bar's Maximum of 5.
+                Try
+                    If RadioButton1.Checked = True Then
+                        ' Steps 0..5 match the bar's Maximum of 5.
+                        ProgressBar1.Value = 0
+                        Dim req As FtpWebRequest = FtpWebRequest.Create("ftp://tgftp.nws.noaa.gov/data/observations/metar/stations/" & entMetar.Text & ".TXT")
+
+
+                        ProgressBar1.Value = 1
+                        Using rsp As FtpWebResponse = req.GetResponse
+
+
+                            ProgressBar1.Value = 2
+                            Using rdr As New StreamReader(rsp.GetResponseStream)
+                                ProgressBar1.Value = 3
+                                Dim str As String = rdr.ReadToEnd
+                                ProgressBar1.Value = 4
+                                TextBox1.Text = str
+                                ProgressBar1.Value = 5
+                            End Using
+                        End Using
+                    End If
+
+                    If RadioButton2.Checked = True Then
+                        ProgressBar1.Value = 0
+                        Dim dreq As HttpWebRequest = HttpWebRequest.Create("http://usa-s1.vatsim.net/data/metar.php?id=" & entMetar.Text)
+                        ProgressBar1.Value = 1
+                        Using drsp As HttpWebResponse = dreq.GetResponse
+                            ProgressBar1.Value = 2
+
+
+                            Using drdr As New StreamReader(drsp.GetResponseStream)
+                                ProgressBar1.Value = 3
+                                Dim dstr As String = drdr.ReadToEnd
+                                ProgressBar1.Value = 4
+                                TextBox1.Text = dstr
+                                ProgressBar1.Value = 5
+                            End Using
+                        End Using
+                    End If
+                Catch ex As WebException
+                    ' An unknown station or a failed connection leaves the last report in place.
                     ProgressBar1.Value = 0
-                    Dim req As FtpWebRequest = FtpWebRequest.Create("ftp://tgftp.nws.noaa.gov/data/observations/metar/stations/" & entMetar.Text & ".TXT")
-
-
-                    ProgressBar1.Value = 1
-                    Dim rsp As FtpWebResponse
-                    rsp = req.GetResponse
-
-
-                    ProgressBar1.Value = 2
-                    Dim rdr As New StreamReader(rsp.GetResponseStream)
-                    ProgressBar1.Value = 3
-                    Dim str As String = rdr.ReadToEnd
-                    ProgressBar1.Value = 4
-                    TextBox1.Text = str
-                    ProgressBar1.Value = 5
-                End If
-
-                If RadioButton2.Checked = True Then
-                    ProgressBar1.Value = 0
-                    Dim dreq As HttpWebRequest = HttpWebRequest.Create("http://usa-s1.vatsim.net/data/metar.php?id=" & entMetar.Text)
-                    ProgressBar1.Value = 1
-                    Dim drsp As HttpWebResponse
-                    drsp = dreq.GetResponse
-                    ProgressBar1.Value = 2
-
-
-                    Dim drdr As New StreamReader(drsp.GetResponseStream)
-                    ProgressBar1.Value = 3
-                    Dim dstr As String = drdr.ReadToEnd
-                    ProgressBar1.Value = 4
-                    TextBox1.Text = dstr
-                    ProgressBar1.Value = 5
-                End If
+                    MsgBox(ex.Message)
+                End Try
 
         End Select
 

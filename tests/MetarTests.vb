@@ -15,12 +15,35 @@ Public Class MetarTests
         driver.Pump()
     End Sub
 
+    ''' <summary>Gets the METAR and returns the text of the message box that this shows.</summary>
+    Private Shared Function GetMetarMessage(ByVal driver As FormDriver, ByVal icao As String) As String
+        Dim shown As String = Nothing
+        ' MsgBox is modal: this timer ticks inside its loop, reads Mono's message box text and
+        ' closes it.
+        Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms
+                                        If open IsNot driver.Form Then
+                                            shown = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open)
+                                            open.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        GetMetar(driver, icao)
+        closer.Dispose()
+        Return shown
+    End Function
+
     <Fact>
     Public Sub NoaaGivesTheStationFile()
         Using driver As New FormDriver()
             GetMetar(driver, "UUEE")
             Assert.Equal(StationFile("UUEE"), driver.Box("TextBox1").Text)
             Assert.Equal(5, CType(driver.Box("ProgressBar1"), ProgressBar).Value)
+            Assert.Contains("(550)", GetMetarMessage(driver, "ZZZZ"))
+            Assert.Equal(StationFile("UUEE"), driver.Box("TextBox1").Text)
+            Assert.Equal(0, CType(driver.Box("ProgressBar1"), ProgressBar).Value)
         End Using
     End Sub
 
@@ -38,22 +61,7 @@ Public Class MetarTests
     Public Sub ShortCodeShowsMessageAndFetchesNothing()
         Using driver As New FormDriver()
             Dim before As String = driver.Box("TextBox1").Text
-            Dim shown As String = Nothing
-            ' MsgBox is modal: this timer ticks inside its loop, reads Mono's message box text and
-            ' closes it.
-            Dim closer As New Timer With {.Interval = 100, .Enabled = True}
-            AddHandler closer.Tick, Sub()
-                                        For Each open As Form In Application.OpenForms
-                                            If open IsNot driver.Form Then
-                                                shown = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open)
-                                                open.Close()
-                                                Exit For
-                                            End If
-                                        Next
-                                    End Sub
-            GetMetar(driver, "UUE")
-            closer.Dispose()
-            Assert.Equal("Enter correct ICAO code", shown)
+            Assert.Equal("Enter correct ICAO code", GetMetarMessage(driver, "UUE"))
             Assert.Equal(before, driver.Box("TextBox1").Text)
         End Using
     End Sub
