@@ -89,7 +89,7 @@ Partial Class Form1
         Me.mmEnt = New System.Windows.Forms.TextBox()
         Me.hpaEnt = New System.Windows.Forms.TextBox()
         Me.Maneuvers = New System.Windows.Forms.TabPage()
-        Me.restimee = New System.Windows.Forms.Label()
+        Me.restime = New System.Windows.Forms.Label()
         Me.Label53 = New System.Windows.Forms.Label()
         Me.resdis = New System.Windows.Forms.Label()
         Me.Label54 = New System.Windows.Forms.Label()
@@ -105,7 +105,7 @@ Partial Class Form1
         Me.Label61 = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
         Me.Label51 = New System.Windows.Forms.Label()
-        Me.Labe5l50 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
         Me.resg = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.resturntime = New System.Windows.Forms.Label()
@@ -747,7 +747,7 @@ Partial Class Form1
         '
         Me.Maneuvers.AutoScroll = True
         Me.Maneuvers.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.Maneuvers.Controls.Add(Me.restimee)
+        Me.Maneuvers.Controls.Add(Me.restime)
         Me.Maneuvers.Controls.Add(Me.Label53)
         Me.Maneuvers.Controls.Add(Me.resdis)
         Me.Maneuvers.Controls.Add(Me.Label54)
@@ -763,7 +763,7 @@ Partial Class Form1
         Me.Maneuvers.Controls.Add(Me.Label61)
         Me.Maneuvers.Controls.Add(Me.Label62)
         Me.Maneuvers.Controls.Add(Me.Label51)
-        Me.Maneuvers.Controls.Add(Me.Labe5l50)
+        Me.Maneuvers.Controls.Add(Me.Label50)
         Me.Maneuvers.Controls.Add(Me.resg)
         Me.Maneuvers.Controls.Add(Me.Label41)
         Me.Maneuvers.Controls.Add(Me.resturntime)
@@ -788,13 +788,13 @@ Partial Class Form1
         Me.Maneuvers.Size = New System.Drawing.Size(240, 243)
         Me.Maneuvers.Text = "Maneuvers"
         '
-        'restimee
+        'restime
         '
-        Me.restimee.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
-        Me.restimee.Location = New System.Drawing.Point(170, 281)
-        Me.restimee.Name = "restimee"
-        Me.restimee.Size = New System.Drawing.Size(54, 12)
-        Me.restimee.Text = "0"
+        Me.restime.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
+        Me.restime.Location = New System.Drawing.Point(170, 281)
+        Me.restime.Name = "restime"
+        Me.restime.Size = New System.Drawing.Size(54, 12)
+        Me.restime.Text = "0"
         '
         'Label53
         '
@@ -924,13 +924,13 @@ Partial Class Form1
         Me.Label51.Size = New System.Drawing.Size(134, 19)
         Me.Label51.Text = "Climb and descent"
         '
-        'Labe5l50
+        'Label50
         '
-        Me.Labe5l50.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.Labe5l50.Location = New System.Drawing.Point(7, 4)
-        Me.Labe5l50.Name = "Labe5l50"
-        Me.Labe5l50.Size = New System.Drawing.Size(70, 19)
-        Me.Labe5l50.Text = "Turns"
+        Me.Label50.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label50.Location = New System.Drawing.Point(7, 4)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(70, 19)
+        Me.Label50.Text = "Turns"
         '
         'resg
         '
@@ -1201,9 +1201,9 @@ Partial Class Form1
     Friend WithEvents Label49 As System.Windows.Forms.Label
     Friend WithEvents speedkts As System.Windows.Forms.TextBox
     Friend WithEvents speedkph As System.Windows.Forms.TextBox
-    Friend WithEvents Labe5l50 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
     Friend WithEvents Label51 As System.Windows.Forms.Label
-    Friend WithEvents restimee As System.Windows.Forms.Label
+    Friend WithEvents restime As System.Windows.Forms.Label
     Friend WithEvents Label53 As System.Windows.Forms.Label
     Friend WithEvents resdis As System.Windows.Forms.Label
     Friend WithEvents Label54 As System.Windows.Forms.Label

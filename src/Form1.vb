@@ -248,7 +248,7 @@ kad2:
         resdis.Text = CStr(Math.Round(resdishuh, 1)) & " km, " & CStr(Math.Round(((resdishuh) * 0.539956803), 1)) & " nm"
         ' Distance divided by speed gives hours. The ×100×0.6 step turns hours into minutes, so
         ' the 50 km at 300 kph above shows 10 min.
-        restimee.Text = CStr(Math.Round((((resdishuh) / (TrackBar1.Value)) * 100) * 0.6, 0)) & " min"
+        restime.Text = CStr(Math.Round((((resdishuh) / (TrackBar1.Value)) * 100) * 0.6, 0)) & " min"
 
         ' The load factor is 1/cos(bank), so a 60° bank gives 2.0.
         resg.Text = CStr(Math.Round(1 / Math.Cos(bankang), 1))
