@@ -313,7 +313,7 @@ kad2:
         If speedkts.Text = "" Then speedkts.Text = "0"
     End Sub
 
-    Private Sub Label42_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles turnang.ParentChanged
+    Private Sub turnang_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles turnang.ParentChanged
 
     End Sub
 

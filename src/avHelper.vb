@@ -3,7 +3,7 @@ Imports System.Io
 
 Public Class avHelper
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub avHelper_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub
@@ -350,7 +350,7 @@ EndHereHPAINHG:
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles entMeters.TextChanged
+    Private Sub entMeters_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles entMeters.TextChanged
 
     End Sub
 
@@ -432,7 +432,7 @@ EndHereHPAINHG:
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hpaEnt.TextChanged
+    Private Sub hpaEnt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hpaEnt.TextChanged
 
     End Sub
 
@@ -461,7 +461,7 @@ EndHereHPAINHG:
 
     End Sub
 
-    Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 
     End Sub
 
@@ -490,11 +490,11 @@ EndHereHPAINHG:
     End Sub
 
 
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bankangle.Scroll
+    Private Sub bankangle_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bankangle.Scroll
         Label27.Text = bankangle.Value
     End Sub
 
-    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles turnangle.Scroll
+    Private Sub turnangle_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles turnangle.Scroll
         Label28.Text = turnangle.Value
     End Sub
 
@@ -507,7 +507,7 @@ EndHereHPAINHG:
     End Sub
 
 
-    Private Sub TrackBar2_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar2.Scroll
+    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar2.Scroll
 
     End Sub
 
