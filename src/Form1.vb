@@ -224,14 +224,12 @@ kad2:
         reslur.Text = CStr(Math.Round(rlur, 1)) & " km, " & CStr(Math.Round((rlur / 1.852), 1)) & " nm"
 
         Dim TAS As Double
-        Dim Bank0 As Double
         Dim ACR, ATT As Double
         TAS = Val(speedkts.Text) * 1.68780986
-        Bank0 = 0.017453292519943295 * bankangle.Value
         ' This is the time for a full 360° circle from TAS in ft/s (1.68781 per knot), to match g
         ' in ft/s². ATT is that time per degree. For example, 270 kts at 30° gives 0.428 s per
         ' degree, so a 90° turn shows 39 seconds.
-        ACR = (2 * Math.PI * TAS) / (32.2 * Math.Tan(Bank0))
+        ACR = (2 * Math.PI * TAS) / (32.2 * Math.Tan(bankang))
         ATT = ACR / 360
         resturntime.Text = CStr(Math.Round(((ATT) * (turnangle.Value)), 0)) & " seconds"
 

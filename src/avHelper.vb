@@ -27,7 +27,6 @@ Public Class avHelper
         Dim turndistance As Double
         Dim bankradian As Double
         Dim airspeed As Double
-        Dim turnangleradian As Double
         Dim roll As Double
         Dim sk1 As Double
 
@@ -273,11 +272,9 @@ EndHereHPAINHG:
 
         airspeed = Val(speedkts.Text) * 1.68780986
 
-        turnangleradian = 0.017453292519943295 * bankangle.Value
-
         ' sk1 is the time for a full circle and gs is that time per degree. Below, gs is reused
         ' for the descent distance.
-        sk1 = 6.283185307179586 * airspeed / ((32.2 * Math.Tan(turnangleradian)))
+        sk1 = 6.283185307179586 * airspeed / ((32.2 * Math.Tan(bankradian)))
         gs = sk1 / 360
 
 
@@ -375,9 +372,6 @@ EndHereHPAINHG:
     ''' on the UI thread and the form does not respond until it returns.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-
-        Dim ICAO As Long
-        ICAO = Len(entMetar.Text)
 
         Select Case Len(entMetar.Text)
             Case Is <= 3
