@@ -51,7 +51,7 @@ Public Class Form1
 
         If tlmeters.Focused = True Then
             If elev.Text = "" Then
-                GoTo kad
+                GoTo EndHereMetersOrFeet1
             End If
             tlfeet.Text = Math.Round(Val(tlmeters.Text) * 3.2808399, 1)
             ' Subtracts 1000 ft for each inch the field pressure is below 29.92. For example, TL
@@ -61,17 +61,17 @@ Public Class Form1
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             tlmeters.Focus()
         End If
-kad:
+EndHereMetersOrFeet1:
         If tlfeet.Focused = True Then
             If elev.Text = "" Then
-                GoTo kad1
+                GoTo EndHereMetersOrFeet2
             End If
             tlmeters.Text = Math.Round(Val(tlfeet.Text) / 3.2808399, 1)
             kvfeet.Text = Math.Round(Val(tlfeet.Text) - ((29.92 - qfein.Text) * 1000), 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             tlfeet.Focus()
         End If
-kad1:
+EndHereMetersOrFeet2:
         If entMeters.Focused = True Then
             entFeet.Text = Math.Round(Val(entMeters.Text) * 3.2808399, 1)
             entNM.Text = Math.Round(Val(entMeters.Text) / 1852, 1)
@@ -177,7 +177,7 @@ kad1:
 
         If hpaEnt.Focused = True Then
             If elev.Text = "" Then
-                GoTo kad2
+                GoTo EndHereHPAINHG
             End If
             mmEnt.Text = Math.Round(Val(hpaEnt.Text) * 0.750061682704, 2)
             inEnt.Text = Math.Round(Val(hpaEnt.Text) * 0.02953, 2)
@@ -190,7 +190,7 @@ kad1:
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
             hpaEnt.Focus()
         End If
-kad2:
+EndHereHPAINHG:
         If inEnt.Focused Then
             ' hPa is written first because the QFE lines below read it back. They use the value
             ' already rounded to two decimals.
@@ -205,11 +205,11 @@ kad2:
         End If
 
         Dim speedh As Double = Val(speedkph.Text) * 1000 / 3600
-        Dim bankang As Double = bankangle.Value * 0.017453292519943295
-        Dim turnang As Double = turnangle.Value * 0.017453292519943295
+        Dim bankradian As Double = bankangle.Value * 0.017453292519943295
+        Dim trad As Double = turnangle.Value * 0.017453292519943295
 
         Dim bang As Double
-        bang = Math.Tan(bankang)
+        bang = Math.Tan(bankradian)
 
         ' The turn radius is v²/(g·tan bank), with v in m/s, and the result is in km rounded to
         ' 0.1. For example, 500 kph at 30° is 138.9 m/s, which gives 3.4 km. The bank slider's
@@ -219,7 +219,7 @@ kad2:
         ' The lead distance to turn is r·tan(turn/2), using the radius already rounded. A 90° turn
         ' gives exactly the radius. The turn slider's maximum of 179 keeps the half angle below
         ' 90°.
-        Dim rlur As Double = rres * Math.Tan((turnang) / 2)
+        Dim rlur As Double = rres * Math.Tan((trad) / 2)
         resradius.Text = CStr(rres) & " km, " & CStr(Math.Round((rres / 1.852), 1)) & " nm"
         reslur.Text = CStr(Math.Round(rlur, 1)) & " km, " & CStr(Math.Round((rlur / 1.852), 1)) & " nm"
 
@@ -229,7 +229,7 @@ kad2:
         ' This is the time for a full 360° circle from TAS in ft/s (1.68781 per knot), to match g
         ' in ft/s². ATT is that time per degree. For example, 270 kts at 30° gives 0.428 s per
         ' degree, so a 90° turn shows 39 seconds.
-        ACR = (2 * Math.PI * TAS) / (32.2 * Math.Tan(bankang))
+        ACR = (2 * Math.PI * TAS) / (32.2 * Math.Tan(bankradian))
         ATT = ACR / 360
         resturntime.Text = CStr(Math.Round(((ATT) * (turnangle.Value)), 0)) & " seconds"
 
@@ -238,50 +238,50 @@ kad2:
         Label60.Text = (TrackBar2.Value / 10) & " m/s, " & CStr(Math.Round((TrackBar2.Value * 196.850393701 / 10), 0)) & " feet/min"
         Label54.Text = (TrackBar1.Value) & " kph, " & CStr(Math.Round((TrackBar1.Value * 0.539956803), 0)) & " knots"
 
-        Dim resdishuh As Double
+        Dim resdiskm As Double
         ' Time in seconds is cdm·10/TrackBar2, and distance in km is that time × kph/3.6/1000,
         ' which folds into this expression. For example, 3000 m at 5.0 m/s is 600 s, and at 300
         ' kph that gives 50 km. Both sliders have a minimum of 1, so the divisor is never zero.
-        resdishuh = (((Val(cdm.Text) / TrackBar2.Value) * ((TrackBar1.Value) * (0.277777778)))) / 100
-        resdis.Text = CStr(Math.Round(resdishuh, 1)) & " km, " & CStr(Math.Round(((resdishuh) * 0.539956803), 1)) & " nm"
+        resdiskm = (((Val(cdm.Text) / TrackBar2.Value) * ((TrackBar1.Value) * (0.277777778)))) / 100
+        resdis.Text = CStr(Math.Round(resdiskm, 1)) & " km, " & CStr(Math.Round(((resdiskm) * 0.539956803), 1)) & " nm"
         ' Distance divided by speed gives hours. The ×100×0.6 step turns hours into minutes, so
         ' the 50 km at 300 kph above shows 10 min.
-        restime.Text = CStr(Math.Round((((resdishuh) / (TrackBar1.Value)) * 100) * 0.6, 0)) & " min"
+        restime.Text = CStr(Math.Round((((resdiskm) / (TrackBar1.Value)) * 100) * 0.6, 0)) & " min"
 
         ' The load factor is 1/cos(bank), so a 60° bank gives 2.0.
-        resg.Text = CStr(Math.Round(1 / Math.Cos(bankang), 1))
+        resg.Text = CStr(Math.Round(1 / Math.Cos(bankradian), 1))
 
-        Dim strr, strh, rwyheading, windheading As Double
-        Dim headwind1 As String
-        headwind1 = "Headwind component: "
+        Dim crosswindkts, headwindkts, rwyheading, windheading As Double
+        Dim WindOrientation As String
+        WindOrientation = "Headwind component: "
 
         windheading = Val(windhdg.Text) * 0.017453292519943295
         rwyheading = Val(rwyhdg.Text) * 0.017453292519943295
         ' A positive value means wind from the right. For example, runway 090 with wind from 120
         ' at 20 kts gives 10 kts from the right.
-        strr = (-Math.Sin(rwyheading - windheading) * Val(windkts.Text))
+        crosswindkts = (-Math.Sin(rwyheading - windheading) * Val(windkts.Text))
         ' A negative value means wind from ahead, so the same example gives 17.3 kts of headwind.
         ' The sign is removed for display below. An exact zero keeps the "Headwind" wording.
-        strh = (-Math.Cos(rwyheading - windheading) * Val(windkts.Text))
+        headwindkts = (-Math.Cos(rwyheading - windheading) * Val(windkts.Text))
 
-        Dim lr1 As String
-        lr1 = "R"
-        If strr > 0 Then lr1 = "R"
-        If strr < 0 Then
-            strr = -strr
-            lr1 = "L"
+        Dim WindDir As String
+        WindDir = "R"
+        If crosswindkts > 0 Then WindDir = "R"
+        If crosswindkts < 0 Then
+            crosswindkts = -crosswindkts
+            WindDir = "L"
         End If
-        If strh > 0 Then
-            headwind1 = "Tailwind component: "
+        If headwindkts > 0 Then
+            WindOrientation = "Tailwind component: "
         End If
-        If strh < 0 Then
-            strh = -strh
-            headwind1 = "Headwind component: "
+        If headwindkts < 0 Then
+            headwindkts = -headwindkts
+            WindOrientation = "Headwind component: "
         End If
         ' There are 1.94384449 kts in one m/s.
-        crosswind.Text = CStr(Math.Round(strr, 1)) & " kts " & CStr(Math.Round((strr / 1.94384449), 1)) & " m/s " & lr1
-        headwind.Text = headwind1
-        headwindd.Text = CStr(Math.Round(strh, 1)) & " kts " & CStr(Math.Round((strh / 1.94384449), 1)) & " m/s "
+        crosswind.Text = CStr(Math.Round(crosswindkts, 1)) & " kts " & CStr(Math.Round((crosswindkts / 1.94384449), 1)) & " m/s " & WindDir
+        headwind.Text = WindOrientation
+        headwindd.Text = CStr(Math.Round(headwindkts, 1)) & " kts " & CStr(Math.Round((headwindkts / 1.94384449), 1)) & " m/s "
 
 
     End Sub

@@ -14,7 +14,7 @@ Public Class avHelper
     ''' outputs are rebuilt on every tick.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim Res As Double
+        Dim transitionlevel As Double
         Dim headwind As Double
         Dim crosswind As Double
         Dim WindDir As String
@@ -28,7 +28,7 @@ Public Class avHelper
         Dim bankradian As Double
         Dim airspeed As Double
         Dim roll As Double
-        Dim sk1 As Double
+        Dim circletime As Double
 
 
 
@@ -48,7 +48,7 @@ Public Class avHelper
 
         ' Read once, before the branches below can rewrite tlfeet. A kvfeet worked out in this
         ' tick uses the tlfeet value from the start of the tick.
-        Res = Val(tlfeet.Text)
+        transitionlevel = Val(tlfeet.Text)
 
         ' The METAR boxes hold text, so the 0 written above is cleared again. This only works
         ' because it comes after that step.
@@ -83,7 +83,7 @@ Public Class avHelper
             tlfeet.Text = Math.Round(Val(tlmeters.Text) * 3.2808399, 1)
             ' Takes 1000 ft per inHg of QFE below 29.92, e.g. TL 6000 ft with QFE 28.92 gives 5000
             ' ft.
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
         End If
@@ -93,7 +93,7 @@ EndHereMetersOrFeet1:
                 GoTo EndHereMetersOrFeet2
             End If
             tlmeters.Text = Math.Round(Val(tlfeet.Text) / 3.2808399, 1)
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
         End If
@@ -129,14 +129,14 @@ EndHereMetersOrFeet2:
         If Me.ActiveControl Is elev Then
 
             elevm.Text = Math.Round(Val(elev.Text) / 3.2808399, 1)
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
         End If
 
 
         If Me.ActiveControl Is elevm Then
             elev.Text = Math.Round(Val(elevm.Text) * 3.2808399, 1)
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
 
@@ -215,7 +215,7 @@ EndHereMetersOrFeet2:
             qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
             qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
             qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
 
@@ -228,7 +228,7 @@ EndHereHPAINHG:
             qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
             qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
             qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
 
@@ -243,7 +243,7 @@ EndHereHPAINHG:
             qfehpa.Text = Math.Round((((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) / 0.02953), 2)
             qfemm.Text = Math.Round(((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000) * 25.4, 2)
             qfein.Text = Math.Round((Val(hpaEnt.Text) * 0.02953) - Val(elev.Text) / 1000, 2)
-            kvfeet.Text = Math.Round(Res - (29.92 - qfein.Text) * 1000, 1)
+            kvfeet.Text = Math.Round(transitionlevel - (29.92 - qfein.Text) * 1000, 1)
             kvmeters.Text = Math.Round(kvfeet.Text / 3.2808399, 1)
 
 
@@ -272,10 +272,10 @@ EndHereHPAINHG:
 
         airspeed = Val(speedkts.Text) * 1.68780986
 
-        ' sk1 is the time for a full circle and gs is that time per degree. Below, gs is reused
-        ' for the descent distance.
-        sk1 = 6.283185307179586 * airspeed / ((32.2 * Math.Tan(bankradian)))
-        gs = sk1 / 360
+        ' circletime is the time for a full circle and gs is that time per degree. Below, gs is
+        ' reused for the descent distance.
+        circletime = 6.283185307179586 * airspeed / ((32.2 * Math.Tan(bankradian)))
+        gs = circletime / 360
 
 
         Label35.Text = Math.Round(gs * turnangle.Value, 0) & " seconds"
