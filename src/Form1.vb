@@ -220,8 +220,8 @@ EndHereHPAINHG:
         ' gives exactly the radius. The turn slider's maximum of 179 keeps the half angle below
         ' 90°.
         Dim rlur As Double = rres * Math.Tan((trad) / 2)
-        resradius.Text = CStr(rres) & " km, " & CStr(Math.Round((rres / 1.852), 1)) & " nm"
-        reslur.Text = CStr(Math.Round(rlur, 1)) & " km, " & CStr(Math.Round((rlur / 1.852), 1)) & " nm"
+        resradius.Text = rres & " km, " & Math.Round((rres / 1.852), 1) & " nm"
+        reslur.Text = Math.Round(rlur, 1) & " km, " & Math.Round((rlur / 1.852), 1) & " nm"
 
         Dim TAS As Double
         Dim ACR, ATT As Double
@@ -231,25 +231,25 @@ EndHereHPAINHG:
         ' degree, so a 90° turn shows 39 seconds.
         ACR = (2 * Math.PI * TAS) / (32.2 * Math.Tan(bankradian))
         ATT = ACR / 360
-        resturntime.Text = CStr(Math.Round(((ATT) * (turnangle.Value)), 0)) & " seconds"
+        resturntime.Text = Math.Round(((ATT) * (turnangle.Value)), 0) & " seconds"
 
         ' TrackBar2 holds vertical speed in tenths of m/s, so its range of 1 to 250 is 0.1 to 25
         ' m/s. TrackBar1 holds ground speed in kph.
-        Label60.Text = (TrackBar2.Value / 10) & " m/s, " & CStr(Math.Round((TrackBar2.Value * 196.850393701 / 10), 0)) & " feet/min"
-        Label54.Text = (TrackBar1.Value) & " kph, " & CStr(Math.Round((TrackBar1.Value * 0.539956803), 0)) & " knots"
+        Label60.Text = (TrackBar2.Value / 10) & " m/s, " & Math.Round((TrackBar2.Value * 196.850393701 / 10), 0) & " feet/min"
+        Label54.Text = (TrackBar1.Value) & " kph, " & Math.Round((TrackBar1.Value * 0.539956803), 0) & " knots"
 
         Dim resdiskm As Double
         ' Time in seconds is cdm·10/TrackBar2, and distance in km is that time × kph/3.6/1000,
         ' which folds into this expression. For example, 3000 m at 5.0 m/s is 600 s, and at 300
         ' kph that gives 50 km. Both sliders have a minimum of 1, so the divisor is never zero.
         resdiskm = (((Val(cdm.Text) / TrackBar2.Value) * ((TrackBar1.Value) * (0.277777778)))) / 100
-        resdis.Text = CStr(Math.Round(resdiskm, 1)) & " km, " & CStr(Math.Round(((resdiskm) * 0.539956803), 1)) & " nm"
+        resdis.Text = Math.Round(resdiskm, 1) & " km, " & Math.Round(((resdiskm) * 0.539956803), 1) & " nm"
         ' Distance divided by speed gives hours. The ×100×0.6 step turns hours into minutes, so
         ' the 50 km at 300 kph above shows 10 min.
-        restime.Text = CStr(Math.Round((((resdiskm) / (TrackBar1.Value)) * 100) * 0.6, 0)) & " min"
+        restime.Text = Math.Round((((resdiskm) / (TrackBar1.Value)) * 100) * 0.6, 0) & " min"
 
         ' The load factor is 1/cos(bank), so a 60° bank gives 2.0.
-        resg.Text = CStr(Math.Round(1 / Math.Cos(bankradian), 1))
+        resg.Text = Math.Round(1 / Math.Cos(bankradian), 1)
 
         Dim crosswindkts, headwindkts, rwyheading, windheading As Double
         Dim WindOrientation As String
@@ -279,24 +279,24 @@ EndHereHPAINHG:
             WindOrientation = "Headwind component: "
         End If
         ' There are 1.94384449 kts in one m/s.
-        crosswind.Text = CStr(Math.Round(crosswindkts, 1)) & " kts " & CStr(Math.Round((crosswindkts / 1.94384449), 1)) & " m/s " & WindDir
+        crosswind.Text = Math.Round(crosswindkts, 1) & " kts " & Math.Round((crosswindkts / 1.94384449), 1) & " m/s " & WindDir
         headwind.Text = WindOrientation
-        headwindd.Text = CStr(Math.Round(headwindkts, 1)) & " kts " & CStr(Math.Round((headwindkts / 1.94384449), 1)) & " m/s "
+        headwindd.Text = Math.Round(headwindkts, 1) & " kts " & Math.Round((headwindkts / 1.94384449), 1) & " m/s "
 
 
     End Sub
 
     Private Sub TrackBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
-        bankang.Text = CStr(bankangle.Value)
+        bankang.Text = bankangle.Value
     End Sub
 
 
     Private Sub TrackBar2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar2.ValueChanged
-        turnang.Text = CStr(turnangle.Value)
+        turnang.Text = turnangle.Value
     End Sub
 
     Private Sub bankangle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bankangle.ValueChanged
-        bankang.Text = CStr(bankangle.Value)
+        bankang.Text = bankangle.Value
     End Sub
 
     ''' <summary>
@@ -316,7 +316,7 @@ EndHereHPAINHG:
     End Sub
 
     Private Sub turnangle_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles turnangle.ValueChanged
-        turnang.Text = CStr(turnangle.Value)
+        turnang.Text = turnangle.Value
     End Sub
 
     Private Sub entMeters_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles entMeters.TextChanged
