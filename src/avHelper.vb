@@ -1,5 +1,5 @@
 Imports System.Net
-Imports System.Io
+Imports System.IO
 
 Public Class avHelper
 
